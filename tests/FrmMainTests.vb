@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Xunit
-
 ''' <summary>
 ''' Runs frm_Main as the program does: shown, with the logs as files named e:\… in a working
 ''' folder of its own (Mono keeps such a path as one file name), under a German culture.
