@@ -41,8 +41,7 @@ Public Class frm_Main
 
         Dim Dateneintraege As Long
 
-        ' Windows file names ignore case, so binFLAGS.TXT and BinFLAGS.TXT are the same file.
-        If IO.File.Exists(ServerDrive + "DezFLAGS.TXT") = False Or IO.File.Exists(ServerDrive + "binFLAGS.TXT") = False Then
+        If IO.File.Exists(ServerDrive + "DezFLAGS.TXT") = False Or IO.File.Exists(ServerDrive + "BinFLAGS.TXT") = False Then
             Me.Enabled = True
             MsgBox("Log Dateien nicht gefunden. Richtiges Laufwerk gewählt ???", MsgBoxStyle.Critical, "Fehler")
             Exit Sub
@@ -82,16 +81,16 @@ Public Class frm_Main
             ' The first 19 characters of the decimal line are the time stamp column.
             If ZeitExportieren.Checked = True Then NewEntry = Mid(Dezbox.SelectedItem, 1, 19) & Separator.SelectedItem
             Eintrag = Dezbox.SelectedItem
-            ' Drops the 19 time stamp characters plus the separator after them; a line under 20
-            ' characters makes Right throw.
-            Eintrag = Microsoft.VisualBasic.Right(Eintrag, Len(Eintrag) - 20)
+            ' Drops the 19 time stamp characters plus the separator after them; a line cut off
+            ' within them leaves an empty text.
+            Eintrag = Mid(Eintrag, 21)
             ' The stripped text replaces the item and is reselected, so SelectedItem below reads
             ' it without the time stamp.
             Dezbox.Items.RemoveAt(i)
             Dezbox.Items.Insert(Int(i), (Eintrag))
             Dezbox.SelectedIndex = i
             Eintrag = Binbox.SelectedItem
-            Eintrag = Microsoft.VisualBasic.Right(Eintrag, Len(Eintrag) - 20)
+            Eintrag = Mid(Eintrag, 21)
             Binbox.Items.RemoveAt(i)
             Binbox.Items.Insert(Int(i), (Eintrag))
             Binbox.SelectedIndex = i
@@ -150,13 +149,13 @@ Public Class frm_Main
 
     ''' <summary>
     ''' Splits one decimal log line into the nine analog fields AF20_1 to AF28_1; the return value
-    ''' carries nothing. The line must hold eight fields each ending in ';', since every scan stops
-    ''' only at a ';'.
+    ''' carries nothing. Every scan stops only at a ';', so one is appended for each of the eight;
+    ''' in a short line, such as a cut-off last record, the missing fields then read 0.
     ''' </summary>
     Private Function ReadINAnalogeWErte(ByVal Werte As String)
         Dim i As Integer
         Dim WerteALT As String
-        WerteALT = Werte
+        WerteALT = Werte & StrDup(8, ";")
 
         Do
             i = i + 1
@@ -229,7 +228,7 @@ Public Class frm_Main
         AF27_1 = CorrectNumber(AF27_1)
         WerteALT = Microsoft.VisualBasic.Right(WerteALT, Len(WerteALT) - i)
 
-        ' The ninth field has no ';' after it and takes the rest of the line.
+        ' The ninth field takes the rest of the line; Val stops at the ';' appended after it.
         AF28_1 = Val(WerteALT)
         AF28_1 = CorrectNumber(AF28_1)
         Return 0

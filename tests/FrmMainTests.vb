@@ -28,13 +28,11 @@ Public Class FrmMainTests
     End Function
 
     ''' <summary>
-    ''' Writes both logs on drive e: (binFLAGS.TXT too: the export checks that name, and file
-    ''' names are case-sensitive here) and picks e: in the drive list.
+    ''' Writes both logs on drive e: and picks e: in the drive list.
     ''' </summary>
     Private Sub WriteLogs(Dez As String(), Bin As String())
         File.WriteAllLines("e:\DezFLAGS.TXT", Dez)
         File.WriteAllLines("e:\BinFLAGS.TXT", Bin)
-        File.WriteAllLines("e:\binFLAGS.TXT", Bin)
         Find(Of ComboBox)("DriveListBox1").SelectedIndex = 4
     End Sub
 
@@ -74,16 +72,22 @@ Public Class FrmMainTests
     Public Sub ExportWritesTheTickedColumnsAsTheFormSays()
         WriteLogs({"16.12.2026 10:00:00;45.3;60.1;0.2;21.5;3.3;1.2;6538.7;5.2;2.9",
                    "16.12.2026 10:01:00;45.4;60.2;0.3;21.6;3.4;1.3;8.1;5.3;2.8",
-                   "16.12.2026 10:02:00;3276.7;60.3;0.4;21.7;3.5;1.4;6553.4;5.4;2.7"},
+                   "16.12.2026 10:02:00;3276.7;60.3;0.4;21.7;3.5;1.4;6553.4;5.4;2.7",
+                   "16.12.2026 10:03:00;45.6;60.4;0.",
+                   "16.12.2026 10:0"},
                   {"16.12.2026 10:00:00;00000000000000010000000000",
                    "16.12.2026 10:01:00;11111111111111101111111111",
-                   "16.12.2026 10:02:00;00000000000000010000000001"})
+                   "16.12.2026 10:02:00;00000000000000010000000001",
+                   "16.12.2026 10:03:00;00000000000000010000000000",
+                   "16.12.2026 10:0"})
 
         Export()
         Assert.Equal({"Datum und Zeit;rH Innen;aH Innen;aH Aussen;R1 Relaisausgang;",
                       "16.12.2026 10:00:00;45,3;-14,9;5,2;1;",
                       "16.12.2026 10:01:00;45,4;8,1;5,3;0;",
-                      "16.12.2026 10:02:00;3276,7;-0,2;5,4;1;"}, File.ReadAllLines(Csv))
+                      "16.12.2026 10:02:00;3276,7;-0,2;5,4;1;",
+                      "16.12.2026 10:03:00;45,6;0;0;1;",
+                      "16.12.2026 10:0;0;0;0;;"}, File.ReadAllLines(Csv))
 
         Find(Of ComboBox)("StepSelect").SelectedIndex = 1
         Find(Of ComboBox)("Separator").SelectedIndex = 1
@@ -91,7 +95,8 @@ Public Class FrmMainTests
         Export()
         Assert.Equal({"rH Innen'aH Innen'aH Aussen'R1 Relaisausgang'",
                       "45,3'-14,9'5,2'1'",
-                      "3276,7'-0,2'5,4'1'"}, File.ReadAllLines(Csv))
+                      "3276,7'-0,2'5,4'1'",
+                      "0'0'0''"}, File.ReadAllLines(Csv))
     End Sub
 
     <Fact>
