@@ -87,12 +87,12 @@ Public Class frm_Main
             ' The stripped text replaces the item and is reselected, so SelectedItem below reads
             ' it without the time stamp.
             Dezbox.Items.RemoveAt(i)
-            Dezbox.Items.Insert(Int(i), (Eintrag))
+            Dezbox.Items.Insert(i, Eintrag)
             Dezbox.SelectedIndex = i
             Eintrag = Binbox.SelectedItem
             Eintrag = Mid(Eintrag, 21)
             Binbox.Items.RemoveAt(i)
-            Binbox.Items.Insert(Int(i), (Eintrag))
+            Binbox.Items.Insert(i, Eintrag)
             Binbox.SelectedIndex = i
 
             ReadINAnalogeWErte(Dezbox.SelectedItem)
@@ -322,9 +322,7 @@ Public Class frm_Main
         Return tempString
     End Function
     Public Function Decimal2Binary(ByVal Dec As Integer) As String
-        Dim bin As String
-        bin = Convert.ToString(Dec, 2)
-        Return bin
+        Return Convert.ToString(Dec, 2)
     End Function
 
     ''' <summary>
