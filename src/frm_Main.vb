@@ -3,10 +3,10 @@ Imports Microsoft.VisualBasic.FileIO
 Public Class frm_Main
 
     ''' <summary>
-    ''' Last values parsed by ReadINAnalogeWErte, read by the export loop for the current row.
+    ''' Last values parsed by ReadInAnalogeWerte, read by the export loop for the current row.
     ''' </summary>
     Dim AF20_1, AF21_1, AF22_1, AF23_1, AF24_1, AF25_1, AF26_1, AF27_1, AF28_1 As String
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Separator.Items.Add(";")
         Separator.Items.Add("'")
         ' Chr(34) adds the double quote as a separator choice.
@@ -95,7 +95,7 @@ Public Class frm_Main
             Binbox.Items.Insert(i, Eintrag)
             Binbox.SelectedIndex = i
 
-            ReadINAnalogeWErte(Dezbox.SelectedItem)
+            ReadInAnalogeWerte(Dezbox.SelectedItem)
             ' Every cell is followed by a separator, so each row ends with one. MakeHeader adds
             ' columns in this same order, and both must change together.
             If AF20.Checked = True Then NewEntry = NewEntry + AF20_1 & Separator.SelectedItem
@@ -152,7 +152,7 @@ Public Class frm_Main
     ''' carries nothing. Every scan stops only at a ';', so one is appended for each of the eight;
     ''' in a short line, such as a cut-off last record, the missing fields then read 0.
     ''' </summary>
-    Private Function ReadINAnalogeWErte(ByVal Werte As String)
+    Private Function ReadInAnalogeWerte(ByVal Werte As String)
         Dim i As Integer
         Dim WerteALT As String
         WerteALT = Werte & StrDup(8, ";")
